@@ -1,0 +1,87 @@
+Public Class Form1Tests
+    ' The first words of each outcome message, by weapon, as Form1 writes them.
+    Const SwordTable = "A little|Wow.|That was a double|The bravest|The dragon took|Swords are"
+    Const BombTable = "Nuclear|Your grenade|Bombs are|Bombs away|BOOOO|That dragon is|Dragon fireballs"
+    Const PunchTable = "The dragon gave|Do you like|Fist versus|Punching dragons|Why would you|FISTFIGHT|It's not smart"
+
+    Private Shared Function Round(action As String, weapon As String, Optional clicks As Integer = 1) As Form1
+        Dim f As New Form1
+        f.Show()
+        CType(f.Controls.Find(action, True)(0), RadioButton).PerformClick()
+        CType(f.Controls.Find(weapon, True)(0), RadioButton).PerformClick()
+        For i = 1 To clicks
+            f.btnGo.PerformClick()
+        Next
+        Return f
+    End Function
+
+    Private Shared Sub AssertLabels(f As Form1)
+        Assert.Equal(f.pbrMine.Value & "%", f.lblYourHealth.Text)
+        Assert.Equal(f.pbrDragon.Value & "%", f.lblDragonHealth.Text)
+    End Sub
+
+    Private Shared Sub AssertFromTable(table As String, message As String)
+        Assert.True(table.Split("|"c).Any(Function(p) message.StartsWith(p)), message)
+    End Sub
+
+    <Fact>
+    Sub StartPutsBothSidesAtFullHealthWithSword()
+        Using f As New Form1
+            f.Show()
+            Assert.Equal("Slay the Dragon!", f.Text)
+            Assert.Equal(100, f.pbrMine.Value)
+            Assert.Equal(100, f.pbrDragon.Value)
+            Assert.Equal("100%", f.lblYourHealth.Text)
+            Assert.Equal("100%", f.lblDragonHealth.Text)
+            Assert.True(f.radSword.Checked)
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData("radSword", SwordTable)>
+    <InlineData("radShotgun", "You were about|Ouch! Shotguns|Try pointing|Just like|Dragons do not|BAM!|Nice shot|Shotguns are hard")>
+    <InlineData("radBomb", BombTable)>
+    <InlineData("radPunch", PunchTable)>
+    Sub AttackRoundShowsTheWeaponsOutcome(weapon As String, table As String)
+        Using f = Round("radAttack", weapon, 2)
+            AssertFromTable(table, f.lblOutput.Text)
+            Assert.DoesNotContain("Healing was", f.lblOutput.Text)
+            Assert.EndsWith(vbCrLf & vbCrLf & "You have pressed the go button 2 times.", f.lblOutput.Text)
+            Assert.Equal("GO!", f.btnGo.Text)
+            AssertLabels(f)
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData("radSword", SwordTable)>
+    <InlineData("radShotgun", "You were about|Ouch! That shotgun|Try pointing|Just like|Dragons do not|Nice shot|Shotguns are hard")>
+    <InlineData("radBomb", BombTable)>
+    <InlineData("radPunch", PunchTable)>
+    Sub HealRoundReportsTheHealAndTheWeaponsOutcome(weapon As String, table As String)
+        Using f = Round("radHeal", weapon)
+            AssertFromTable(table, f.lblOutput.Text)
+            Assert.Matches(vbCrLf & "Healing was (un)?successful\." & vbCrLf, f.lblOutput.Text)
+            Assert.Contains("You have pressed the go button 1 times.", f.lblOutput.Text)
+            AssertLabels(f)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub GameEndsWhenABarReachesZero()
+        Using f = Round("radAttack", "radShotgun", 0)
+            Dim clicks = 0
+            Do While f.btnGo.Text = "GO!" And clicks < 200
+                Assert.True(f.pbrMine.Value > 0 And f.pbrDragon.Value > 0)
+                f.btnGo.PerformClick()
+                clicks += 1
+            Loop
+            Assert.Equal("Play Again", f.btnGo.Text)
+            AssertLabels(f)
+            Dim ending = If(f.pbrMine.Value = 0,
+                            If(f.pbrDragon.Value = 0, "You both died. Nobody wins.", "Oh no! You died."),
+                            "You killed the Dragon! Well done.")
+            Assert.Equal(0, Math.Min(f.pbrMine.Value, f.pbrDragon.Value))
+            Assert.Equal(ending & vbCrLf & vbCrLf & "You have pressed the go button " & clicks & " times.", f.lblOutput.Text)
+        End Using
+    End Sub
+End Class
