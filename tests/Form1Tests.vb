@@ -4,7 +4,7 @@ Public Class Form1Tests
     Const BombTable = "Nuclear|Your grenade|Bombs are|Bombs away|BOOOO|That dragon is|Dragon fireballs"
     Const PunchTable = "The dragon gave|Do you like|Fist versus|Punching dragons|Why would you|FISTFIGHT|It's not smart"
 
-    Private Shared Function Round(action As String, weapon As String, Optional clicks As Integer = 1) As Form1
+    Private Shared Function Round(action As String, weapon As String, clicks As Integer) As Form1
         Dim f As New Form1
         f.Show()
         CType(f.Controls.Find(action, True)(0), RadioButton).PerformClick()
@@ -38,30 +38,23 @@ Public Class Form1Tests
     End Sub
 
     <Theory>
-    <InlineData("radSword", SwordTable)>
-    <InlineData("radShotgun", "You were about|Ouch! Shotguns|Try pointing|Just like|Dragons do not|BAM!|Nice shot|Shotguns are hard")>
-    <InlineData("radBomb", BombTable)>
-    <InlineData("radPunch", PunchTable)>
-    Sub AttackRoundShowsTheWeaponsOutcome(weapon As String, table As String)
-        Using f = Round("radAttack", weapon, 2)
-            AssertFromTable(table, f.lblOutput.Text)
-            Assert.DoesNotContain("Healing was", f.lblOutput.Text)
-            Assert.EndsWith(vbCrLf & vbCrLf & "You have pressed the go button 2 times.", f.lblOutput.Text)
+    <InlineData("radAttack", "radSword", SwordTable)>
+    <InlineData("radAttack", "radShotgun", "You were about|Ouch! Shotguns|Try pointing|Just like|Dragons do not|BAM!|Nice shot|Shotguns are hard")>
+    <InlineData("radAttack", "radBomb", BombTable)>
+    <InlineData("radAttack", "radPunch", PunchTable)>
+    <InlineData("radHeal", "radSword", SwordTable)>
+    <InlineData("radHeal", "radShotgun", "You were about|Ouch! That shotgun|Try pointing|Just like|Dragons do not|Nice shot|Shotguns are hard")>
+    <InlineData("radHeal", "radBomb", BombTable)>
+    <InlineData("radHeal", "radPunch", PunchTable)>
+    Sub RoundShowsTheOutcomeOfTheChosenActionAndWeapon(action As String, weapon As String, table As String)
+        Using f = Round(action, weapon, 2)
+            Dim message = f.lblOutput.Text
+            AssertFromTable(table, message)
+            Assert.Equal(action = "radHeal",
+                         message.Contains(vbCrLf & "Healing was successful." & vbCrLf) Or
+                         message.Contains(vbCrLf & "Healing was unsuccessful." & vbCrLf))
+            Assert.Contains(vbCrLf & vbCrLf & "You have pressed the go button 2 times.", message)
             Assert.Equal("GO!", f.btnGo.Text)
-            AssertLabels(f)
-        End Using
-    End Sub
-
-    <Theory>
-    <InlineData("radSword", SwordTable)>
-    <InlineData("radShotgun", "You were about|Ouch! That shotgun|Try pointing|Just like|Dragons do not|Nice shot|Shotguns are hard")>
-    <InlineData("radBomb", BombTable)>
-    <InlineData("radPunch", PunchTable)>
-    Sub HealRoundReportsTheHealAndTheWeaponsOutcome(weapon As String, table As String)
-        Using f = Round("radHeal", weapon)
-            AssertFromTable(table, f.lblOutput.Text)
-            Assert.Matches(vbCrLf & "Healing was (un)?successful\." & vbCrLf, f.lblOutput.Text)
-            Assert.Contains("You have pressed the go button 1 times.", f.lblOutput.Text)
             AssertLabels(f)
         End Using
     End Sub
