@@ -26,6 +26,7 @@ Public Class Form1
         If btnGo.Text = "Play Again" Then
             Application.Exit()
             Application.Restart()
+            Exit Sub
         End If
         'Creating a Random object
         Dim r As New Random
@@ -330,7 +331,7 @@ Public Class Form1
                     pbrDragon.Increment(-2)
                     lblOutput.Text = "Shotguns are hard to aim." +
                         vbCrLf + vbCrLf + "Healing was " + hmsg + "." +
-                        vbCrLf + vbCrLf + "You have pressed the go button " & numberofclicks & " times." + "Bananas"
+                        vbCrLf + vbCrLf + "You have pressed the go button " & numberofclicks & " times."
             End Select
         ElseIf radHeal.Checked And radBomb.Checked Then
             numberofclicks += 1
