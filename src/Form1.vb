@@ -38,7 +38,7 @@ Public Class Form1
         Dim num As Integer
         Dim healnum As Integer
         Dim hmsg As String
-        Dim bm As Boolean
+        Dim healed As Boolean
         'Code blocks for each combination of attack/defense and weapon
         If radAttack.Checked And radSword.Checked = True Then
             numberofclicks += 1
@@ -210,20 +210,20 @@ Public Class Form1
         ElseIf radHeal.Checked And radSword.Checked = True Then
             numberofclicks += 1
             ' healnum is 1 to 10, so healing succeeds half the time. The two cases cover every
-            ' value, so hmsg and bm are always set before use.
+            ' value, so hmsg and healed are always set before use.
             healnum = r.Next(1, 11)
             Select Case healnum
                 Case 1 To 5
                     hmsg = "unsuccessful"
-                    bm = False
+                    healed = False
                 Case 6 To 10
                     hmsg = "successful"
-                    bm = True
+                    healed = True
             End Select
             ' Healing is applied before the attack outcome, and Increment stops at 100, so the
             ' order changes the result. At 95% a successful heal followed by a -14 hit leaves 86%,
             ' while hitting first would leave 97%.
-            If bm = True Then
+            If healed = True Then
                 pbrMine.Increment(16)
             End If
             num = r.Next(1, 8)
@@ -276,12 +276,12 @@ Public Class Form1
             Select Case healnum
                 Case 1 To 5
                     hmsg = "unsuccessful"
-                    bm = False
+                    healed = False
                 Case 6 To 10
                     hmsg = "successful"
-                    bm = True
+                    healed = True
             End Select
-            If bm = True Then
+            If healed = True Then
                 pbrMine.Increment(16)
             End If
             num = r.Next(1, 101)
@@ -339,12 +339,12 @@ Public Class Form1
             Select Case healnum
                 Case 1 To 5
                     hmsg = "unsuccessful"
-                    bm = False
+                    healed = False
                 Case 6 To 10
                     hmsg = "successful"
-                    bm = True
+                    healed = True
             End Select
-            If bm = True Then
+            If healed = True Then
                 pbrMine.Increment(16)
             End If
             num = r.Next(1, 61)
@@ -398,12 +398,12 @@ Public Class Form1
             Select Case healnum
                 Case 1 To 5
                     hmsg = "unsuccessful"
-                    bm = False
+                    healed = False
                 Case 6 To 10
                     hmsg = "successful"
-                    bm = True
+                    healed = True
             End Select
-            If bm = True Then
+            If healed = True Then
                 pbrMine.Increment(16)
             End If
             num = r.Next(1, 51)
