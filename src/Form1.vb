@@ -33,8 +33,8 @@ Public Class Form1
         ' Random.Next excludes its upper bound, so each of these is a fresh value from -30 to 0.
         ' Both are drawn on every click, but only the bomb and punch outcomes that add them use
         ' them, and the player's and the dragon's amounts are independent.
-        Dim dmgN As Integer = r.Next(-30, 1)
-        Dim dmgD As Integer = r.Next(-30, 1)
+        Dim dmgMine As Integer = r.Next(-30, 1)
+        Dim dmgDragon As Integer = r.Next(-30, 1)
         Dim num As Integer
         Dim healnum As Integer
         Dim hmsg As String
@@ -128,7 +128,7 @@ Public Class Form1
             End Select
         ElseIf radAttack.Checked And radBomb.Checked = True Then
             numberofclicks += 1
-            ' num is 1 to 60. The three bands from 8 to 40 all apply the random dmgN and dmgD and
+            ' num is 1 to 60. The three bands from 8 to 40 all apply the random dmgMine and dmgDragon and
             ' differ only in their message; together they have a 33 in 60 chance.
             num = r.Next(1, 61)
             Select Case num
@@ -144,18 +144,18 @@ Public Class Form1
                     lblOutput.Text = "Your grenade landed in the dragon's mouth." +
                         vbCrLf + vbCrLf + "You have pressed the go button " & numberofclicks & " times."
                 Case 8 To 26
-                    pbrMine.Increment(dmgN)
-                    pbrDragon.Increment(dmgD)
+                    pbrMine.Increment(dmgMine)
+                    pbrDragon.Increment(dmgDragon)
                     lblOutput.Text = "Bombs are unpredictable." +
                         vbCrLf + vbCrLf + "You have pressed the go button " & numberofclicks & " times."
                 Case 27 To 32
-                    pbrMine.Increment(dmgN)
-                    pbrDragon.Increment(dmgD)
+                    pbrMine.Increment(dmgMine)
+                    pbrDragon.Increment(dmgDragon)
                     lblOutput.Text = "Bombs away!" +
                         vbCrLf + vbCrLf + "You have pressed the go button " & numberofclicks & " times."
                 Case 33 To 40
-                    pbrMine.Increment(dmgN)
-                    pbrDragon.Increment(dmgD)
+                    pbrMine.Increment(dmgMine)
+                    pbrDragon.Increment(dmgDragon)
                     lblOutput.Text = "BOOOOOOOOOOM" +
                         vbCrLf + vbCrLf + "You have pressed the go button " & numberofclicks & " times."
                 Case 41 To 50
@@ -198,8 +198,8 @@ Public Class Form1
                     lblOutput.Text = "Why would you fight a dragon with your bare hands? You could get yourself killed!" +
                         vbCrLf + vbCrLf + "You have pressed the go button " & numberofclicks & " times."
                 Case 38 To 44
-                    pbrMine.Increment(dmgN)
-                    pbrDragon.Increment(dmgD)
+                    pbrMine.Increment(dmgMine)
+                    pbrDragon.Increment(dmgDragon)
                     lblOutput.Text = "FISTFIGHT!!!" +
                         vbCrLf + vbCrLf + "You have pressed the go button " & numberofclicks & " times."
                 Case 45 To 50
@@ -349,7 +349,7 @@ Public Class Form1
             End If
             num = r.Next(1, 61)
             ' Fixed dragon damage is halved compared with the attack-only bomb branch (-18 becomes
-            ' -9, -16 becomes -8). The bands using the random dmgD are not halved.
+            ' -9, -16 becomes -8). The bands using the random dmgDragon are not halved.
             Select Case num
                 Case 1, 2
                     pbrMine.Value = 1
@@ -363,20 +363,20 @@ Public Class Form1
                         vbCrLf + vbCrLf + "Healing was " + hmsg + "." +
                         vbCrLf + vbCrLf + "You have pressed the go button " & numberofclicks & " times."
                 Case 8 To 26
-                    pbrMine.Increment(dmgN)
-                    pbrDragon.Increment(dmgD)
+                    pbrMine.Increment(dmgMine)
+                    pbrDragon.Increment(dmgDragon)
                     lblOutput.Text = "Bombs are unpredictable." +
                         vbCrLf + vbCrLf + "Healing was " + hmsg + "." +
                         vbCrLf + vbCrLf + "You have pressed the go button " & numberofclicks & " times."
                 Case 27 To 32
-                    pbrMine.Increment(dmgN)
-                    pbrDragon.Increment(dmgD)
+                    pbrMine.Increment(dmgMine)
+                    pbrDragon.Increment(dmgDragon)
                     lblOutput.Text = "Bombs away!" +
                         vbCrLf + vbCrLf + "Healing was " + hmsg + "." +
                         vbCrLf + vbCrLf + "You have pressed the go button " & numberofclicks & " times."
                 Case 33 To 40
-                    pbrMine.Increment(dmgN)
-                    pbrDragon.Increment(dmgD)
+                    pbrMine.Increment(dmgMine)
+                    pbrDragon.Increment(dmgDragon)
                     lblOutput.Text = "BOOOOOOOOOOM" +
                         vbCrLf + vbCrLf + "Healing was " + hmsg + "." +
                         vbCrLf + vbCrLf + "You have pressed the go button " & numberofclicks & " times."
@@ -437,8 +437,8 @@ Public Class Form1
                         vbCrLf + vbCrLf + "Healing was " + hmsg + "." +
                         vbCrLf + vbCrLf + "You have pressed the go button " & numberofclicks & " times."
                 Case 38 To 44
-                    pbrMine.Increment(dmgN)
-                    pbrDragon.Increment(dmgD)
+                    pbrMine.Increment(dmgMine)
+                    pbrDragon.Increment(dmgDragon)
                     lblOutput.Text = "FISTFIGHT!!!" +
                         vbCrLf + vbCrLf + "Healing was " + hmsg + "." +
                         vbCrLf + vbCrLf + "You have pressed the go button " & numberofclicks & " times."
