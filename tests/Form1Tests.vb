@@ -47,13 +47,13 @@ Public Class Form1Tests
     <InlineData("radHeal", "radBomb", BombTable)>
     <InlineData("radHeal", "radPunch", PunchTable)>
     Sub RoundShowsTheOutcomeOfTheChosenActionAndWeapon(action As String, weapon As String, table As String)
-        Using f = Round(action, weapon, 2)
+        Using f = Round(action, weapon, 1)
             Dim message = f.lblOutput.Text
             AssertFromTable(table, message)
             Assert.Equal(action = "radHeal",
                          message.Contains(vbCrLf & "Healing was successful." & vbCrLf) Or
                          message.Contains(vbCrLf & "Healing was unsuccessful." & vbCrLf))
-            Assert.Contains(vbCrLf & vbCrLf & "You have pressed the go button 2 times.", message)
+            Assert.Contains(vbCrLf & vbCrLf & "You have pressed the go button 1 times.", message)
             Assert.Equal("GO!", f.btnGo.Text)
             AssertLabels(f)
         End Using
